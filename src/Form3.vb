@@ -10,8 +10,8 @@ Public Class Form3
     ''' FileOk fires only after the user confirms a file, so cancelling keeps the current text.
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Dim reader As New System.IO.StreamReader(OpenFileDialog1.FileName)
-        TextBox1.Text = reader.ReadToEnd
-        reader.Close()
+        Using reader As New System.IO.StreamReader(OpenFileDialog1.FileName)
+            TextBox1.Text = reader.ReadToEnd
+        End Using
     End Sub
 End Class
