@@ -10,7 +10,7 @@ Public Class Form3
     ''' FileOk fires only after the user confirms a file, so cancelling keeps the current text.
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Using reader As New System.IO.StreamReader(OpenFileDialog1.FileName)
+        Using reader As New StreamReader(OpenFileDialog1.FileName)
             TextBox1.Text = reader.ReadToEnd
         End Using
     End Sub
